@@ -1,5 +1,11 @@
 Public Class Tests
 
+    ' Mono reads applicationSettings only from the entry assembly's .config, never the
+    ' test assembly's, so the tests point the setting at this machine in memory.
+    Public Sub New()
+        JGSPRedVoznje.My.MySettings.Default("latestVersionUrl") = "http://127.0.0.1:8765/version.txt"
+    End Sub
+
     Private Class StartProbe
         Inherits JGSPRedVoznje.My.MyApplication
 
@@ -40,6 +46,33 @@ Public Class Tests
     Public Sub AboutTextComesFromResources()
         Using about As New Form2()
             Assert.StartsWith("JGSP Novi Sad", about.Label1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadLeavesZeroWhenNothingAnswers()
+        Using main As New Form1()
+            main.Show()
+            Assert.Equal("0", main.latestVersion)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadTakesServedLatestVersion()
+        Using server As New System.Net.HttpListener()
+            server.Prefixes.Add("http://127.0.0.1:8765/")
+            server.Start()
+            System.Threading.Tasks.Task.Run(
+                Sub()
+                    Dim response = server.GetContext().Response
+                    Dim body = System.Text.Encoding.ASCII.GetBytes("9.0.0.0" & vbCrLf)
+                    response.OutputStream.Write(body, 0, body.Length)
+                    response.Close()
+                End Sub)
+            Using main As New Form1()
+                main.Show()
+                Assert.Equal("9.0.0.0", main.latestVersion)
+            End Using
         End Using
     End Sub
 End Class

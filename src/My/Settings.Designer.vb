@@ -38,6 +38,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.author.example/jgsp-novi-sad-red-voznje/version.txt")>  _
+        Public ReadOnly Property latestVersionUrl() As String
+            Get
+                Return CType(Me("latestVersionUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
